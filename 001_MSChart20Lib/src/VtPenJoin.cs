@@ -1,0 +1,16 @@
+using System;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+namespace MSChart20Lib
+{
+    /// <summary>
+    /// Line corner join kinds.
+    /// </summary>
+    [Guid("B8CC5B9E-BD29-11D1-B137-0000F8753F5D")]
+    public enum VtPenJoin
+    {
+        VtPenJoinMiter,
+        VtPenJoinRound,
+        VtPenJoinBevel,
+    }
+}
