@@ -5,6 +5,13 @@ Partial Public Class [Global]
 		InitializeComponent()
 	End Sub
 
+	'Required by the Component Designer
+	Private components As System.ComponentModel.IContainer
+
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		components = New System.ComponentModel.Container()
+	End Sub
+
 	''' <summary>
 	''' ASP.NET binds these handlers to application and session events by method name, so renaming
 	''' one stops it from firing.

@@ -28,7 +28,7 @@ Public Class WebForm1
 	End Sub
 
 	Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-		CalculateValues()
+		If Page.IsValid Then CalculateValues()
 	End Sub
 
 	Private Sub CalculateValues()

@@ -9,6 +9,13 @@ Partial Public Class [Global]
         InitializeComponent()
     End Sub
 
+    'Required by the Component Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        components = New System.ComponentModel.Container()
+    End Sub
+
     ''' <summary>
     ''' ASP.NET binds these handlers by their names, so renaming one means it silently stops being
     ''' called.

@@ -1,0 +1,25 @@
+#!/usr/bin/env bash
+# Builds every part, starts what the tests need (the three sites, a display), runs every test,
+# stops what it started, and prints "N passed, N failed".
+set -u
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+dotnet build all.slnx -nologo -v q || exit 1
+
+pids=()
+trap 'kill "${pids[@]}" 2>/dev/null; wait 2>/dev/null' EXIT
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & pids+=($!)
+  export DISPLAY=:97
+fi
+for site in 004_WebForms:8004 006_LoanSlicer:8006 007_HelloWorld:8007; do
+  bash serve-site.sh "${site%%:*}/src" "${site##*:}" >/dev/null & pids+=($!)
+done
+for port in 8004 8006 8007; do
+  for i in $(seq 60); do curl -sf -o /dev/null "http://127.0.0.1:$port/" && break; sleep 1; done
+done
+
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+mono "$runner" tests/*/bin/Debug/net48/*Tests.dll -parallel none -noshadow | tee test-output.log
+awk '/^ +[A-Za-z]+ +Total:/ { gsub(",", ""); t += $3; f += $7 + $5 }
+     END { printf "%d passed, %d failed\n", t - f, f; exit (f > 0 || t == 0) }' test-output.log
