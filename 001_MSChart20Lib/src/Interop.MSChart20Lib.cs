@@ -8,6 +8,11 @@ namespace MSChart20Lib {
     using System.Collections;
     using stdole;
 
+	public interface IVcColor
+	{
+		[DispId(5)]
+		void Set(short Red, short Green, short Blue);
+	}
 	/// <summary>
 	/// Calls on this dual interface go through the vtable. Members must keep the type library's
 	/// order and signatures, and each DispId must match it. A change sends calls to the wrong slot
@@ -214,6 +219,83 @@ namespace MSChart20Lib {
 	{
 		[DispId(3)]
 		void Set(VtChPieWeightBasis Basis, VtChPieWeightStyle Style);
+	}
+	[ComImport(), Guid("E9E0750E-BA0A-11D1-B137-0000F8753F5D")]
+	public interface DataPoint : IVcDataPoint
+	{
+	}
+	public interface Label
+	{
+	}
+	[ComImport(), Guid("E9E0750A-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(LabelsClass))]
+	public interface Labels : IVcLabels, IEnumerable
+	{
+	}
+	[ComImport(), Guid("E9E074CB-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(LCoorClass))]
+	public interface LCoor : IVcLCoor
+	{
+	}
+	[ComImport(), Guid("E9E074E8-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(LegendClass))]
+	public interface Legend : IVcLegend
+	{
+	}
+	[ComImport(), Guid("E9E074EC-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(LightSourceClass))]
+	public interface LightSource : IVcLightSource
+	{
+	}
+	[ComImport(), Guid("E9E074EE-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(LightSourcesClass))]
+	public interface LightSources : IVcLightSources, IEnumerable
+	{
+	}
+	[CoClass(typeof(MSChartClass))]
+	public interface MSChart : _DMSChart, _DMSChartEvents_Event
+	{
+	}
+	[ComImport(), Guid("E9E07511-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(SeriesClass))]
+	public interface Series : IVcSeries
+	{
+	}
+	[ComImport(), Guid("E9E07513-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(SeriesCollectionClass))]
+	public interface SeriesCollection : IVcSeriesCollection, IEnumerable
+	{
+	}
+	[ComImport(), Guid("E9E074E4-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(TitleClass))]
+	public interface Title : IVcTitle
+	{
+	}
+	[ComImport(), Guid("E9E074F2-BA0A-11D1-B137-0000F8753F5D"), CoClass(typeof(View3dClass))]
+	public interface View3d : IVcView3d
+	{
+	}
+	[CoClass(typeof(VtColorClass))]
+	public interface VtColor : IVcColor
+	{
+	}
+	public interface _DMSChart
+	{
+		[DispId(-552), TypeLibFunc((short)0x40)]
+		void AboutBox();
+		[DispId(-550)]
+		void Refresh();
+		[DispId(49)]
+		void EditPaste();
+		[DispId(50)]
+		void EditCopy();
+		[DispId(52)]
+		void Layout();
+		[DispId(53)]
+		void ToDefaults();
+		[DispId(56)]
+		void SelectPart(short part, short index1, short index2, short index3, short index4);
+		[DispId(57)]
+		void GetSelectedPart(out short part, out short index1, out short index2, out short index3, out short index4);
+		[DispId(59)]
+		void TwipsToChartPart(int xVal, int yVal, out short part, out short index1, out short index2, out short index3, out short index4);
+		[DispId(1552)]
+		void OLEDrag();
+	}
+	public interface _DMSChartEvents_Event
+	{
 	}
 	/// <summary>
 	/// These classes have no bodies of their own. InternalCall externs are routed by the runtime to
