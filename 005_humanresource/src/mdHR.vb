@@ -21,7 +21,7 @@ Module mdHR
         gsContract1 = "No Limit"
         gsContract2 = "One Year"
         gsContract3 = "Two Months"
-        gsCon = "Initial Catalog=HUMANRESOURCE;Data Source=192.168.1.252;persist security info=False;user id=usrhr;password=<password>;"
+        gsCon = ConfigurationManager.ConnectionStrings("humanresource").ConnectionString
         gdHours = 8
     End Sub
 
