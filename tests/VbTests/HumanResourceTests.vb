@@ -16,7 +16,7 @@ Public Class HumanResourceTests
         Dim login As frmLogin = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   login = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault()
+                                   login = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
                                    If login IsNot Nothing Then timer.Stop() : login.Close()
                                End Sub
         timer.Start()

@@ -1,0 +1,14 @@
+Imports System.Data.SqlClient
+
+''' <summary>Reads the program's database directly, to see what a form wrote.</summary>
+Public Module Db
+    Public Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Using cn As New SqlConnection(humanresource.gsCon), cmd As New SqlCommand(sql, cn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+End Module
