@@ -128,7 +128,6 @@ Public Class frmDepartment
     ''' </summary>
     Private Sub GetData()
 
-        dgView.Controls.Clear()
 
         Dim SqlConnection2 As New SqlConnection(sConnString)
         sqlDataAdapter2 = New SqlDataAdapter("Select Dept,Name as DepartmentName from tblDepartment", SqlConnection2)

@@ -27,6 +27,7 @@ Public Class frmLogin
             lbMsg.Text = "Invalid Password, Type your own password and try again!"
         Else
             gsUserName = UID
+            Me.DialogResult = DialogResult.OK
             Me.Hide()
         End If
     End Sub

@@ -136,7 +136,6 @@ Public Class frmTitle
     End Sub
 
     Private Sub GetData()
-        dgView.Controls.Clear()
         Dim connection As SqlConnection = New SqlConnection(sConnString)
         sqlDataAdapter2 = New SqlDataAdapter("Select TitleID,Description as TitleName from tblTitle", connection)
         ' Creating the builder attaches it to the adapter, so Update can generate insert, update

@@ -17,7 +17,7 @@ Public Class CategoryTests
     End Function
 
     Private Sub CheckCategory(ByVal create As Func(Of Form), ByVal table As String, ByVal key As String, ByVal name As String, ByVal emptyMessage As String)
-        Dim id As String = "Z" & Environment.TickCount Mod 100000
+        Dim id As String = Db.NewKey("Z")
         Dim nameSql As String = "select " & name & " from " & table & " where " & key & "=@p0"
         Dim form = create()
         form.Show()

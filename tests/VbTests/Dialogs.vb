@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' Runs an action that opens modal windows (message boxes, the login dialog) and closes each one
-''' once it is up, as a person would.
+''' once it is up, as a person would. The main window (the MDI container) is left open.
 ''' </summary>
 Public Module Dialogs
     ''' <summary>Gives the windows that opened during the action; message boxes as their texts.</summary>
@@ -12,7 +12,7 @@ Public Module Dialogs
         Dim before = Application.OpenForms.Cast(Of Form)().ToList()
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form)().Except(before).Where(Function(w) w.Visible).ToList()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().Except(before).Where(Function(w) w.Visible AndAlso Not w.IsMdiContainer).ToList()
                                        Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                        seen.Add(If(text Is Nothing, f.GetType().Name, CStr(text.GetValue(f))))
                                        f.Close()

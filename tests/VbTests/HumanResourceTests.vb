@@ -13,15 +13,7 @@ Public Class HumanResourceTests
         Assert.Equal(ConfigurationManager.ConnectionStrings("humanresource").ConnectionString, gsCon)
         Assert.Contains(Application.OpenForms.OfType(Of frmFlash)(), Function(f) Not f.Visible)
 
-        Dim login As frmLogin = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   login = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
-                                   If login IsNot Nothing Then timer.Stop() : login.Close()
-                               End Sub
-        timer.Start()
-        main.Show()
-        Assert.NotNull(login)
+        Assert.Equal({"frmLogin"}, ClosedDuring(Sub() main.Show()))
         main.Close()
     End Sub
 

@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports humanresource
 Imports Xunit
 
@@ -18,12 +19,30 @@ Public Class LoginTests
     End Function
 
     <Fact>
-    Public Sub UnknownUserWrongPasswordAndRightPair()
+    Public Sub UnknownUserAndWrongPasswordShowTheirMessages()
         Assert.Equal(Tuple.Create("UserID is not existing, please try again!", True), TryLogin("nobody", "admin"))
         Assert.Equal(Tuple.Create("Invalid Password, Type your own password and try again!", True), TryLogin("admin", "wrong"))
+    End Sub
+
+    <Fact>
+    Public Sub RightPairHidesTheDialogAndLeavesTheMainWindowInUse()
+        Dim main As New frmMain
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim login = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
+                                   If login Is Nothing Then Return
+                                   timer.Stop()
+                                   login.txtUser.Text = "admin"
+                                   login.txtPwd.Text = "admin"
+                                   login.cmdLogin.PerformClick()
+                               End Sub
         gsUserName = Nothing
-        Assert.False(TryLogin("admin", "admin").Item2)
+        timer.Start()
+        main.Show()
         Assert.Equal("admin", gsUserName)
+        Assert.False(Application.OpenForms.OfType(Of frmLogin)().Any(Function(f) f.Visible))
+        Assert.True(main.Enabled)
+        main.Close()
     End Sub
 
     <Fact>
