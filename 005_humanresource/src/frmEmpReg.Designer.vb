@@ -657,6 +657,7 @@ Partial Class frmEmpReg
         'txtID
         '
         Me.txtID.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtID.Enabled = False
         Me.txtID.Location = New System.Drawing.Point(104, 32)
         Me.txtID.MaxLength = 10
         Me.txtID.Name = "txtID"

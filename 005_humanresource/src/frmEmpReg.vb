@@ -167,7 +167,6 @@ Public Class frmEmpReg
         Me.Hide()
     End Sub
     Private Sub GetData(ByVal strDept As String)
-        dgView.Controls.Clear()
 
         Dim _Connection As New SqlConnection(sConnString)
         Dim sqlCmdBuilder As SqlCommandBuilder
@@ -189,6 +188,7 @@ Public Class frmEmpReg
         ' has no @Dept placeholder.
         If strDept <> "ALL" Then sqlDataAdapter2.SelectCommand.Parameters.AddWithValue("@Dept", strDept)
         sqlCmdBuilder = New SqlCommandBuilder(sqlDataAdapter2)
+        dsDataSet = New DataSet
         ' Fill opens and closes _Connection itself, since the connection is closed when Fill is
         ' called.
         sqlDataAdapter2.Fill(dsDataSet, _table)
@@ -316,9 +316,7 @@ Public Class frmEmpReg
         txtOldPosition.Text = ""
         txtOldDepartment.Text = ""
         txtReason.Text = ""
-        ' txtSalary is the personal section's Ref. Salary box; the experience salary box is
-        ' txtoldSalary.
-        txtSalary.Text = ""
+        txtoldSalary.Text = ""
     End Sub
     Private Sub newfam()
         txtFullname.Text = ""
@@ -360,20 +358,23 @@ Public Class frmEmpReg
     ''' at a time.
     ''' </summary>
     Private Sub cmdEdu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdu.Click
+        selecttype = "EDU"
         grbEdu.Visible = False
         grbExp.Visible = False
         grbFam.Visible = False
         dgEEF.Visible = True
     End Sub
 
-    Private Sub cmdExp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdu.Click
+    Private Sub cmdExp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExp.Click
+        selecttype = "EXP"
         grbEdu.Visible = False
         grbExp.Visible = False
         grbFam.Visible = False
         dgEEF.Visible = True
     End Sub
 
-    Private Sub cmdFam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdu.Click
+    Private Sub cmdFam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFam.Click
+        selecttype = "FAM"
         grbEdu.Visible = False
         grbExp.Visible = False
         grbFam.Visible = False
