@@ -11,7 +11,9 @@ Public Class EmpRegTests
 
     Private Shared Function Seed(ByVal first As String, Optional ByVal deptColumn As String = "DeptID1", Optional ByVal dept As String = "") As String
         Dim id As String = Db.NewKey("E")
-        Db.Scalar("insert into tblEmployeeMast(ID, Firstname, " & deptColumn & ") values(@p0, @p1, @p2)", id, first, dept)
+        ' Registration always writes DeptID1, so a seeded employee has one too.
+        Db.Scalar("insert into tblEmployeeMast(ID, Firstname, DeptID1) values(@p0, @p1, '')", id, first)
+        Db.Scalar("update tblEmployeeMast set " & deptColumn & "=@p1 where ID=@p0", id, dept)
         Return id
     End Function
 

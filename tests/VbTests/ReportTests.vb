@@ -64,10 +64,10 @@ Public Class ReportTests
         Using reports As New frmReports
             reports.Show()
             reports.optQ.Checked = True
-            Run(reports, "sd.rpt", reports.btnOK)
+            Assert.Equal({CurDir()}, Run(reports, "sd.rpt", reports.btnOK))
             Assert.Equal(dept, Db.Scalar("select Department from tblRptDistribution where Period = @p0 and Department = @p1", "02/2005", dept))
             reports.optY.Checked = True
-            Run(reports, "sd.rpt", reports.btnOK)
+            Assert.Equal({CurDir()}, Run(reports, "sd.rpt", reports.btnOK))
             Assert.Equal(dept, Db.Scalar("select Department from tblRptDistribution where Period = @p0 and Department = @p1", "2005", dept))
         End Using
     End Sub
