@@ -81,11 +81,7 @@ Public Class EmpRegTests
             Assert.Equal({"Do you want to delete this employee " & id & " Leaving ?"}, ClosedDuring(Sub() form.cmdDelete.PerformClick()))
             Assert.Contains(id, Listed(form))
             ' Closing the question is no Yes; this time the question gets Yes.
-            Dim yes As New Timer With {.Interval = 50}
-            AddHandler yes.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.DialogResult = DialogResult.Yes)
-            yes.Start()
-            form.cmdDelete.PerformClick()
-            yes.Stop()
+            ClosedDuring(Sub() form.cmdDelete.PerformClick(), Sub(question) question.DialogResult = DialogResult.Yes)
             Assert.DoesNotContain(id, Listed(form))
         End Using
         Assert.Null(Db.Scalar("select ID from tblEmployeeMast where ID=@p0", id))

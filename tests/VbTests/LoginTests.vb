@@ -27,18 +27,13 @@ Public Class LoginTests
     <Fact>
     Public Sub RightPairHidesTheDialogAndLeavesTheMainWindowInUse()
         Dim main As New frmMain
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim login = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
-                                   If login Is Nothing Then Return
-                                   timer.Stop()
-                                   login.txtUser.Text = "admin"
-                                   login.txtPwd.Text = "admin"
-                                   login.cmdLogin.PerformClick()
-                               End Sub
         gsUserName = Nothing
-        timer.Start()
-        main.Show()
+        ClosedDuring(Sub() main.Show(), Sub(f)
+                                            Dim login = CType(f, frmLogin)
+                                            login.txtUser.Text = "admin"
+                                            login.txtPwd.Text = "admin"
+                                            login.cmdLogin.PerformClick()
+                                        End Sub)
         Assert.Equal("admin", gsUserName)
         Assert.False(Application.OpenForms.OfType(Of frmLogin)().Any(Function(f) f.Visible))
         Assert.True(main.Enabled)
