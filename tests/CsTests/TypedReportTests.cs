@@ -1,4 +1,6 @@
+using System;
 using System.ComponentModel;
+using CrystalDecisions.ReportSource;
 using humanresource;
 using Xunit;
 
@@ -6,31 +8,19 @@ namespace CsTests
 {
     public class TypedReportTests
     {
-        [Fact]
-        public void CachedSDCreatesNewSDOnItsSite()
+        [Theory]
+        [InlineData(typeof(CachedSD), typeof(SD))]
+        [InlineData(typeof(CachedEC), typeof(EC))]
+        public void CreateReportGivesANewReportOnTheComponentsSite(Type cachedType, Type reportType)
         {
             var container = new Container();
-            var cached = new CachedSD();
-            container.Add(cached);
+            var cached = (ICachedReport)Activator.CreateInstance(cachedType);
+            container.Add((IComponent)cached);
 
             var report = cached.CreateReport();
 
-            Assert.IsType<SD>(report);
-            Assert.Same(cached.Site, report.Site);
-            Assert.NotSame(report, cached.CreateReport());
-        }
-
-        [Fact]
-        public void CachedECCreatesNewECOnItsSite()
-        {
-            var container = new Container();
-            var cached = new CachedEC();
-            container.Add(cached);
-
-            var report = cached.CreateReport();
-
-            Assert.IsType<EC>(report);
-            Assert.Same(cached.Site, report.Site);
+            Assert.IsType(reportType, report);
+            Assert.Same(((IComponent)cached).Site, report.Site);
             Assert.NotSame(report, cached.CreateReport());
         }
 
