@@ -297,6 +297,7 @@ Public Class frmEmpReg
         txtDOI.Text = ""
         txtDepartment.Text = ""
         txtPosition.Text = ""
+        txtSalary.Text = ""
         chkGender.Checked = False
         chkMarital.Checked = False
     End Sub

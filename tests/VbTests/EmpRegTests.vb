@@ -42,7 +42,7 @@ Public Class EmpRegTests
 
     <Fact>
     Public Sub NewThenSaveInsertsAnAvailableEmployee()
-        Dim id As String = Db.NewKey("E")
+        Dim id As String = Db.NewKey("E"), second As String = Db.NewKey("E")
         Using form As New frmEmpReg
             form.Show()
             form.cmdNew1.PerformClick()
@@ -50,10 +50,15 @@ Public Class EmpRegTests
             form.txtID.Text = id : form.txtFName.Text = "New" : form.txtLName.Text = "Hire"
             Assert.Equal({"Please click New button first"}, ClosedDuring(Sub() form.cmdSave.PerformClick()))
             form.cmdNew.PerformClick()
-            form.txtID.Text = id : form.txtFName.Text = "New" : form.txtLName.Text = "Hire" : form.txtDepartment.Text = "D1"
+            form.txtID.Text = id : form.txtFName.Text = "New" : form.txtLName.Text = "Hire" : form.txtDepartment.Text = "D1" : form.txtSalary.Text = "1500"
+            Assert.Empty(ClosedDuring(Sub() form.cmdSave.PerformClick()))
+            ' New empties every personal box, Ref. Salary too, so what is typed next is all that is saved.
+            form.cmdNew.PerformClick()
+            form.txtID.Text = second : form.txtFName.Text = "Next" : form.txtLName.Text = "Hire" : form.txtSalary.Text &= "2000"
             Assert.Empty(ClosedDuring(Sub() form.cmdSave.PerformClick()))
         End Using
         Assert.Equal("New", Db.Scalar("select Firstname from tblEmployeeMast where ID=@p0 and Availble=1 and DeptID='D1'", id))
+        Assert.Equal("2000", Db.Scalar("select Salary from tblEmployeeMast where ID=@p0", second))
     End Sub
 
     <Fact>
