@@ -55,7 +55,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' End stops the process at once, without closing forms or running Dispose.
     ''' </summary>
-    Public Sub MenuItemBClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub MenuItemBClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         End
     End Sub
 #End Region
