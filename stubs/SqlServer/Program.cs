@@ -282,9 +282,7 @@ class Session
             BVarChar(w, "");
             BVarChar(w, "");
             w.Write(1);
-            o.Write((byte)0xAA);
-            o.Write((ushort)b.Length);
-            o.Write(b.ToArray());
+            Token(0xAA, b);
             return Error;
         }
     }
@@ -445,9 +443,7 @@ class Session
             w.Write((ushort)table.Length);
             w.Write(Encoding.Unicode.GetBytes(table));
         }
-        o.Write((byte)0xA4);
-        o.Write((ushort)b.Length);
-        o.Write(b.ToArray());
+        Token(0xA4, b);
         b.SetLength(0);
         for (var i = 0; i < schema.Rows.Count; i++)
         {
@@ -460,9 +456,15 @@ class Session
             w.Write((byte)((table == null ? 0x04 : 0) | (column["IsKey"] is true ? 0x08 : 0) | (different ? 0x20 : 0)));
             if (different) BVarChar(w, baseName);
         }
-        o.Write((byte)0xA5);
-        o.Write((ushort)b.Length);
-        o.Write(b.ToArray());
+        Token(0xA5, b);
+    }
+
+    // A token whose body is preceded by its length in bytes.
+    void Token(byte token, MemoryStream body)
+    {
+        o.Write(token);
+        o.Write((ushort)body.Length);
+        o.Write(body.ToArray());
     }
 
     void WriteValue(Kind kind, bool fixedLength, object value)
