@@ -1,5 +1,6 @@
 using System;
 using System.ComponentModel;
+using CrystalDecisions.CrystalReports.Engine;
 using CrystalDecisions.ReportSource;
 using humanresource;
 using Xunit;
@@ -24,30 +25,16 @@ namespace CsTests
             Assert.NotSame(report, cached.CreateReport());
         }
 
-        [Fact]
-        public void SDSectionsFollowTheLayout()
+        // EC's section properties are declared out of index order; its layout lists the sections to match.
+        [Theory]
+        [InlineData(typeof(SD), 5)]
+        [InlineData(typeof(EC), 7)]
+        public void EachSectionPropertyGivesTheSectionItsNameSays(Type reportType, int count)
         {
-            var report = new SD();
+            var report = Activator.CreateInstance(reportType);
 
-            Assert.Equal("Section1", report.Section1.Name);
-            Assert.Equal("Section2", report.Section2.Name);
-            Assert.Equal("Section3", report.Section3.Name);
-            Assert.Equal("Section4", report.Section4.Name);
-            Assert.Equal("Section5", report.Section5.Name);
-        }
-
-        [Fact]
-        public void ECSectionsAreFoundByNameOutOfIndexOrder()
-        {
-            var report = new EC();
-
-            Assert.Equal("Section1", report.Section1.Name);
-            Assert.Equal("Section2", report.Section2.Name);
-            Assert.Equal("Section3", report.Section3.Name);
-            Assert.Equal("Section4", report.Section4.Name);
-            Assert.Equal("Section5", report.Section5.Name);
-            Assert.Equal("Section6", report.Section6.Name);
-            Assert.Equal("Section7", report.Section7.Name);
+            for (var n = 1; n <= count; n++)
+                Assert.Equal("Section" + n, ((Section)reportType.GetProperty("Section" + n).GetValue(report)).Name);
         }
     }
 }
