@@ -23,7 +23,13 @@ for port in 8004 8006 8007; do
   for i in $(seq 60); do curl -sf -o /dev/null "http://127.0.0.1:$port/" && break; sleep 1; done
 done
 
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-mono "$runner" tests/*/bin/Debug/net48/*Tests.dll -parallel none -noshadow | tee test-output.log
+# The tests run in the runner's own domain (-noappdomain): Mono can hang when it unloads a test domain
+# whose timer thread it aborts in the middle of a sort. So the runner runs from the VB tests' folder,
+# with their config (the program's connection string).
+runner=$(dirname "$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)")
+bin=tests/VbTests/bin/Debug/net48
+cp "$runner"/xunit.console.exe "$runner"/xunit.runner.*.dll "$bin"/
+cp "$bin"/VbTests.dll.config "$bin"/xunit.console.exe.config
+mono "$bin"/xunit.console.exe tests/*/bin/Debug/net48/*Tests.dll -parallel none -noshadow -noappdomain | tee test-output.log
 awk '/^ +[A-Za-z]+ +Total:/ { gsub(",", ""); t += $3; f += $7 + $5 }
      END { printf "%d passed, %d failed\n", t - f, f; exit (f > 0 || t == 0) }' test-output.log
