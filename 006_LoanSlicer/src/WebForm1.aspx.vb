@@ -42,7 +42,11 @@ Public Class WebForm1
 
 		dblMI = dblMI / 1200
 		lngN = lngY * 12
-		dblM = dblP * (dblMI / (1 - ((1 + dblMI) ^ -lngN)))
+		If dblMI = 0 Then
+			dblM = dblP / lngN
+		Else
+			dblM = dblP * (dblMI / (1 - ((1 + dblMI) ^ -lngN)))
+		End If
 
 		lblMonthlyPayment.Text = "Monthly Payment: " & Format(dblM, "$#,##0.00")
 
@@ -53,6 +57,7 @@ Public Class WebForm1
 
 		Dim dblSlicer As Double
 		Dim dblInterest As Double
+		Dim dblNewInterest As Double
 		Dim dblOriginalBalance As Double
 		Dim dtmDate As Date
 		Dim objDT As DataTable
@@ -90,13 +95,14 @@ Public Class WebForm1
 			objDR(1) = Format(dblP, "$#,##0.00")
 			objDR(2) = Format(dblM, "$#,##0.00")
 			dblInterest = (dblP * dblMI)
+			dblNewInterest = (dblOriginalBalance * dblMI)
 			objDR(3) = Format(dblInterest, "$#,##0.00")
 			objDR(4) = Format(dblM - dblInterest, "$#,##0.00")
 			objDR(5) = Format(dblP - (dblM - dblInterest), "$#,##0.00")
 			If (dblOriginalBalance >= 0) Then
 				objDR(6) = Format(dblSlicer, "$#,##0.00")
-				objDR(7) = Format(dblSlicer - dblInterest, "$#,##0.00")
-				objDR(8) = Format(dblOriginalBalance - (dblSlicer - dblInterest), "$#,##0.00")
+				objDR(7) = Format(dblSlicer - dblNewInterest, "$#,##0.00")
+				objDR(8) = Format(dblOriginalBalance - (dblSlicer - dblNewInterest), "$#,##0.00")
 			Else
 				objDR(6) = "PAID"
 				objDR(7) = "IN"
@@ -105,7 +111,7 @@ Public Class WebForm1
 			objDT.Rows.Add(objDR)
 			dtmDate = DateAdd(DateInterval.Month, 1, dtmDate)
 			dblP = dblP - (dblM - dblInterest)
-			dblOriginalBalance = dblOriginalBalance - (dblSlicer - dblInterest)
+			dblOriginalBalance = dblOriginalBalance - (dblSlicer - dblNewInterest)
 		End While
 
 		With dgValues

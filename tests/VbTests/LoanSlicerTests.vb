@@ -33,6 +33,8 @@ Public Class LoanSlicerTests
         Dim grid = Rows(Calculate("10000", "300"))
         Assert.Equal("$300.00", grid(1)(6))
         Assert.Equal("$250.00", grid(1)(7))
+        ' The sliced schedule's interest comes from its own, lower balance.
+        Assert.Equal("$251.25", grid(2)(7))
     End Sub
 
     <Fact>
