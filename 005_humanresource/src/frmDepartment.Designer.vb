@@ -190,15 +190,14 @@ Partial Class frmDepartment
         'SqlInsertCommand1
         '
         Me.SqlInsertCommand1.CommandText = "INSERT INTO dbo.Title(TitleID, Description) VALUES (@TitleID, @Description); SELEC" & _
-        "T TitleID, Description FROM dbo.Title"
+        "T TitleID, Description FROM dbo.Title WHERE (TitleID = @TitleID)"
         Me.SqlInsertCommand1.Connection = Me.SqlConnection1
         Me.SqlInsertCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@TitleID", System.Data.SqlDbType.NVarChar, 10, "TitleID"))
         Me.SqlInsertCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Description", System.Data.SqlDbType.NVarChar, 50, "Description"))
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "data source=192.168.1.252;initial catalog=HUMANRESOURCE;persist security info=Fal" & _
-        "se;user id=sa;password=YOUR_PASSWORD;workstation id=WORKSTATION1;packet size=4096"
+        Me.SqlConnection1.ConnectionString = gsCon
         '
         'SqlSelectCommand1
         '
@@ -207,8 +206,11 @@ Partial Class frmDepartment
         '
         'SqlCommand1
         '
-        Me.SqlCommand1.CommandText = "SELECT TitleID, Description FROM Title"
+        Me.SqlCommand1.CommandText = "UPDATE Title SET TitleID = @TitleID, Description = @Description WHERE (TitleID = @Original_TitleID)"
         Me.SqlCommand1.Connection = Me.SqlConnection1
+        Me.SqlCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@TitleID", System.Data.SqlDbType.NVarChar, 10, "TitleID"))
+        Me.SqlCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Description", System.Data.SqlDbType.NVarChar, 50, "Description"))
+        Me.SqlCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_TitleID", System.Data.SqlDbType.NVarChar, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TitleID", System.Data.DataRowVersion.Original, Nothing))
         '
         'frmDepartment
         '

@@ -29,6 +29,10 @@ Public Class frmDepartment
             Try
                 mySQLConnection.Open()
                 mySQLCommand.ExecuteNonQuery()
+                ' The boxes are cleared only once the insert went through, so a failed one keeps
+                ' what was typed.
+                txtID.Text = ""
+                txtName.Text = ""
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             Finally
@@ -37,10 +41,8 @@ Public Class frmDepartment
                 If mySQLConnection.State = ConnectionState.Open Then mySQLConnection.Close()
             End Try
 
-            ' These lines run after the Finally, so the boxes are cleared even when the insert
-            ' fails.
-            txtID.Text = ""
-            txtName.Text = ""
+            ' Reloading lists the new department in the grid that Back returns to.
+            GetData()
         End If
     End Sub
     Private Sub RetrieveData()
@@ -69,6 +71,8 @@ Public Class frmDepartment
 
     End Sub
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
+        ' An empty list has no current row to read.
+        If dsDataSet.Tables("tblDepartment").Rows.Count = 0 Then Exit Sub
         ' Column 0 is Dept because the select lists it first, so reordering that select changes
         ' which row gets deleted.
         Dim field0 = dgView.Item(dgView.CurrentCell.RowNumber, 0)

@@ -24,21 +24,25 @@ Public Class frmEmpChart
          + "from tblEmployeeMast Group by DeptID", accCon)
         'insert the data to the chart data
         accCon.Open()
-        inti = ReturnNo("select count(distinct deptid) as No from tblemployeemast")
+        Try
+            ' Counts the groups as Group by makes them, employees without a department among them.
+            inti = ReturnNo("select count(*) as No from (select distinct deptid from tblemployeemast) as d")
 
-        ' Size the array to one row per department, with column 0 taking the DeptID and column 1
-        ' its staff count.
-        ReDim a(inti - 1, 1)
-        ' The same counter now serves as the row index while the reader fills the array.
-        inti = 0
-        Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
-        While dr.Read()
-            a(inti, 0) = dr.GetString(0)
-            a(inti, 1) = dr.GetInt32(1)
-            inti = inti + 1
-        End While
-        MSChart.ChartData = a
-        dr.Close()
-        accCon.Close()
+            ' Size the array to one row per department, with column 0 taking the DeptID and column 1
+            ' its staff count.
+            ReDim a(inti - 1, 1)
+            ' The same counter now serves as the row index while the reader fills the array.
+            inti = 0
+            Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader()
+            While dr.Read()
+                a(inti, 0) = Convert.ToString(dr(0))
+                a(inti, 1) = dr.GetInt32(1)
+                inti = inti + 1
+            End While
+            MSChart.ChartData = a
+            dr.Close()
+        Finally
+            accCon.Close()
+        End Try
     End Sub
 End Class

@@ -95,6 +95,8 @@ Public Class frmEmpReg
                 ' This runs after the Try block whether or not the insert succeeded, so a failed
                 ' save also needs New before retrying.
                 txtID.Enabled = False
+                ' Reloading lists the new employee in the grid that Back returns to.
+                GetData(cbDept.Text)
             End If
         End If
     End Sub
@@ -127,6 +129,8 @@ Public Class frmEmpReg
     End Sub
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Dim strNo As String
+        ' An empty list has no current row to read.
+        If dsDataSet.Tables(0).Rows.Count = 0 Then Exit Sub
         ' Column 0 is ID and column 1 is FirstName, following the select list in GetData.
         strNo = dgView.Item(dgView.CurrentCell.RowNumber, 0)
         If MsgBox("Do you want to delete this employee " & strNo & " " & dgView.Item(dgView.CurrentCell.RowNumber, 1) & " ?", MsgBoxStyle.YesNo, gsWelcome) = MsgBoxResult.Yes Then
@@ -251,6 +255,7 @@ Public Class frmEmpReg
     End Sub
     Private Sub cmdDetail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetail.Click
         Dim strNo As String
+        If dsDataSet.Tables(0).Rows.Count = 0 Then Exit Sub
         strNo = dgView.Item(dgView.CurrentCell.RowNumber, 0)
         ' An empty ID leaves the list panel showing.
         If strNo <> "" Then
@@ -388,14 +393,15 @@ Public Class frmEmpReg
             MsgBox("Can not insert data of Education into tblEducationEmp without EmployeeNo", MsgBoxStyle.Critical, gsWelcome)
             Exit Sub
         Else
-            Dim strSql As String = "Insert into tblEducationEmp(ID,From,To,[Mode of Training],Graduate,School,Subject,Qualification)"
-            strSql = strSql & " values(@ID,@From,@To,@Mode,@Grade,@Subject,@Diploma)"
+            Dim strSql As String = "Insert into tblEducationEmp(ID,[From],[To],[Mode of Training],Graduate,School,Subject,Qualification)"
+            strSql = strSql & " values(@ID,@From,@To,@Mode,@Grade,@School,@Subject,@Diploma)"
             Dim mySqlCommand As SqlClient.SqlCommand = New SqlCommand(strSql, mySQLConnection)
             mySqlCommand.Parameters.AddWithValue("@ID", txtID.Text)
             mySqlCommand.Parameters.AddWithValue("@From", txtFrom.Text)
             mySqlCommand.Parameters.AddWithValue("@To", txtTo.Text)
             mySqlCommand.Parameters.AddWithValue("@Mode", txtMode.Text)
             mySqlCommand.Parameters.AddWithValue("@Grade", txtGrade.Text)
+            mySqlCommand.Parameters.AddWithValue("@School", txtUniversity.Text)
             mySqlCommand.Parameters.AddWithValue("@Subject", txtSubject.Text)
             mySqlCommand.Parameters.AddWithValue("@Diploma", txtDiploma.Text)
             Try
@@ -413,12 +419,12 @@ Public Class frmEmpReg
             MsgBox("Can not insert data of Experience into tblExperienceEmp without EmployeeNo", MsgBoxStyle.Critical, gsWelcome)
             Exit Sub
         Else
-            Dim strSql As String = "Insert into tblExperienceEmp(ID,From,To,Company,Address,Position,Department,Salary,[Reasons for Resignation])"
+            Dim strSql As String = "Insert into tblExperienceEmp(ID,[From],[To],Company,Address,Position,Department,Salary,[Reasons for Resignation])"
             strSql = strSql & " values(@ID,@From,@To,@Company,@Address,@Position,@Department,@Salary,@Reason)"
             Dim mySqlCommand As SqlClient.SqlCommand = New SqlCommand(strSql, mySQLConnection)
             mySqlCommand.Parameters.AddWithValue("@ID", txtID.Text)
-            mySqlCommand.Parameters.AddWithValue("@From", txtFrom.Text)
-            mySqlCommand.Parameters.AddWithValue("@To", txtTo.Text)
+            mySqlCommand.Parameters.AddWithValue("@From", txtExpFrom.Text)
+            mySqlCommand.Parameters.AddWithValue("@To", txtExpTo.Text)
             mySqlCommand.Parameters.AddWithValue("@Company", txtCompany.Text)
             mySqlCommand.Parameters.AddWithValue("@Address", txtCompanyAddress.Text)
             mySqlCommand.Parameters.AddWithValue("@Position", txtOldPosition.Text)
@@ -441,17 +447,14 @@ Public Class frmEmpReg
             Exit Sub
         Else
             Dim strSql As String = "Insert into tblFamilyRelationEmp(ID,Relation,Name,DOB,Address,Profession )"
-            strSql = strSql & " values(@ID,@From,@To,@Company,@Address,@Position,@Department,@Salary,@Reason)"
+            strSql = strSql & " values(@ID,@Relation,@Name,@DOB,@Address,@Profession)"
             Dim mySqlCommand As SqlClient.SqlCommand = New SqlCommand(strSql, mySQLConnection)
             mySqlCommand.Parameters.AddWithValue("@ID", txtID.Text)
-            mySqlCommand.Parameters.AddWithValue("@From", txtFrom.Text)
-            mySqlCommand.Parameters.AddWithValue("@To", txtTo.Text)
-            mySqlCommand.Parameters.AddWithValue("@Company", txtCompany.Text)
-            mySqlCommand.Parameters.AddWithValue("@Address", txtCompanyAddress.Text)
-            mySqlCommand.Parameters.AddWithValue("@Position", txtOldPosition.Text)
-            mySqlCommand.Parameters.AddWithValue("@Department", txtOldDepartment.Text)
-            mySqlCommand.Parameters.AddWithValue("@Salary", txtoldSalary.Text)
-            mySqlCommand.Parameters.AddWithValue("@Reason", txtReason.Text)
+            mySqlCommand.Parameters.AddWithValue("@Relation", txtRelation.Text)
+            mySqlCommand.Parameters.AddWithValue("@Name", txtFullname.Text)
+            mySqlCommand.Parameters.AddWithValue("@DOB", txtAge.Text)
+            mySqlCommand.Parameters.AddWithValue("@Address", txtRelationAddress.Text)
+            mySqlCommand.Parameters.AddWithValue("@Profession", txtCareer.Text)
             Try
                 mySQLConnection.Open()
                 mySqlCommand.ExecuteNonQuery()

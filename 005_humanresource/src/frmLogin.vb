@@ -13,17 +13,20 @@ Public Class frmLogin
         Dim UID As String = ""
         Dim pwd As String = ""
         cn.Open()
-        Dim reader As SqlClient.SqlDataReader = cmd.ExecuteReader()
-        While reader.Read()
-            UID = reader.GetString(1)
-            pwd = reader.GetString(2)
-        End While
-        reader.Close()
-        cn.Close()
+        Try
+            Dim reader As SqlClient.SqlDataReader = cmd.ExecuteReader()
+            While reader.Read()
+                UID = reader.GetString(1)
+                pwd = reader.GetString(2)
+            End While
+            reader.Close()
+        Finally
+            cn.Close()
+        End Try
 
         If UID = "" Then
             lbMsg.Text = "UserID is not existing, please try again!"
-        ElseIf pwd <> txtPwd.Text Then
+        ElseIf pwd <> HashPassword(txtPwd.Text, pwd) Then
             lbMsg.Text = "Invalid Password, Type your own password and try again!"
         Else
             gsUserName = UID

@@ -67,7 +67,7 @@ Public Class frmReports
         getPeriod("M")
         LoadReport("M")
         cmbDepartment.Items.Contains(0)
-        For sYear = 1990 To 2010
+        For sYear = 1990 To Year(Today)
             cmbYear.Items.Add(sYear)
         Next
     End Sub
@@ -135,6 +135,9 @@ Public Class frmReports
             Case "sd.rpt"
                 sSql = "sp_empdistribution " & QuoteLiteral(OptPeriod)
 
+            Case Else
+                ' No report chosen, or one without a procedure: nothing to run or show.
+                Exit Sub
 
         End Select
         MsgBox(CurDir())
@@ -162,8 +165,10 @@ Public Class frmReports
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        ' Shows the report without running its stored procedure first.
-        csView.ReportSource = Strings.Right(lstReports.SelectedItem, Len(lstReports.SelectedItem) - (InStr(lstReports.SelectedItem, "-")))
+        ' Shows the report without running its stored procedure first; with none chosen there is
+        ' nothing to show.
+        If lstReports.SelectedIndex < 0 Then Exit Sub
+        csView.ReportSource = "c:\humanresource\humanresource\" & Strings.Right(lstReports.SelectedItem, Len(lstReports.SelectedItem) - (InStr(lstReports.SelectedItem, "-")))
         csView.RefreshReport()
     End Sub
 

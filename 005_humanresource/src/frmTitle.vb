@@ -29,6 +29,10 @@ Public Class frmTitle
             Try
                 MySQLConnection.Open()
                 cmdToExecute.ExecuteNonQuery()
+                ' The fields are cleared only once the insert went through, so a failed one keeps
+                ' what was typed.
+                txtID.Text = ""
+                txtName.Text = ""
             Catch myerror As Exception
                 MessageBox.Show(myerror.ToString) 'display the error message on a dialog box
             Finally
@@ -38,10 +42,8 @@ Public Class frmTitle
                     MySQLConnection.Close()
                 End If
             End Try
-            ' The fields are cleared after the Try, so they are emptied even when the insert
-            ' failed.
-            txtID.Text = ""
-            txtName.Text = ""
+            ' Reloading lists the new title in the grid that Back returns to.
+            GetData()
         End If
     End Sub
 
@@ -79,6 +81,8 @@ Public Class frmTitle
     Private dsDataSet As New DataSet()
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
+        ' An empty list has no current row to read.
+        If dsDataSet.Tables("tblTitle").Rows.Count = 0 Then Exit Sub
         ' Column 0 is TitleID, taken from the current row only.
         Dim s = dgView.Item(dgView.CurrentCell.RowNumber, 0)
         Dim cmdToExecute As SqlCommand = New SqlCommand("Delete from tblTitle where TitleID=@TitleID", Me.MySQLConnection)

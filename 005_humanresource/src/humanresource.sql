@@ -4,9 +4,10 @@
 CREATE TABLE tblUsers (
     UserID int IDENTITY(1,1) PRIMARY KEY,
     Username nvarchar(50) NOT NULL,
-    Password nvarchar(50) NOT NULL
+    Password nvarchar(100) NOT NULL
 );
-INSERT INTO tblUsers (Username, Password) VALUES ('admin', 'admin');
+-- Passwords are kept as "salt:hash" (mdHR.HashPassword); the built-in admin's password is admin.
+INSERT INTO tblUsers (Username, Password) VALUES ('admin', 'Tj+LmVq93/MebDz3sWTPQA==:lAwjCskVN3bt39ggW/bkairZVBWIfeMFn2SSyluph+0=');
 
 CREATE TABLE tblTitle (
     TitleID nvarchar(10) NOT NULL PRIMARY KEY,

@@ -34,11 +34,26 @@ Module mdHR
         Dim oCommand As New SqlCommand(strSQL, oConn)
         Dim oReader As SqlDataReader
         oConn.Open()
-        oReader = oCommand.ExecuteReader()
-        oReader.Read()
-        ReturnNo = oReader.GetInt32(0)
-        oReader.Close()
-        oConn.Close()
+        Try
+            oReader = oCommand.ExecuteReader()
+            oReader.Read()
+            ReturnNo = oReader.GetInt32(0)
+            oReader.Close()
+        Finally
+            oConn.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' tblUsers keeps each password as "salt:hash", both Base64, the hash being PBKDF2 (SHA-256,
+    ''' 10000 rounds) of the password with that salt. Gives a typed password in the same form, with
+    ''' the salt of the stored one, so the two are equal only for the right password.
+    ''' </summary>
+    Function HashPassword(ByVal password As String, ByVal stored As String) As String
+        Dim salt As String = Split(stored, ":")(0)
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(password, Convert.FromBase64String(salt), 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return salt & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
     End Function
 
     ''' <summary>

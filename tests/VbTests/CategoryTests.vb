@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports humanresource
 Imports Xunit
@@ -21,6 +22,7 @@ Public Class CategoryTests
         Dim nameSql As String = "select " & name & " from " & table & " where " & key & "=@p0"
         Dim form = create()
         form.Show()
+        Assert.Equal(gsCon, form.GetType().GetProperty("SqlConnection1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form).ConnectionString)
         Click(form, "cmdNew1")
         Assert.Equal({emptyMessage}, Click(form, "cmdSave"))
 
@@ -29,6 +31,8 @@ Public Class CategoryTests
         Assert.Empty(Click(form, "cmdSave"))
         Assert.Equal("", Find(Of TextBox)(form, "txtID").Text & Find(Of TextBox)(form, "txtName").Text)
         Assert.Equal("Added", Db.Scalar(nameSql, id))
+        Click(form, "cmdBack")
+        Assert.Single(CType(Find(Of DataGrid)(form, "dgView").DataSource, DataSet).Tables(table).Select(key & "='" & id & "'"))
         form.Close()
 
         form = create()

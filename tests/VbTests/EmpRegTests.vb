@@ -28,8 +28,9 @@ Public Class EmpRegTests
 
     <Fact>
     Public Sub ListShowsAvailableEmployeesAndDepartmentFiltersOnItsThreeColumns()
-        Dim dept As String = Db.NewKey("R")
+        Dim dept As String = Db.NewKey("R"), none As String = Db.NewKey("R")
         Db.Scalar("insert into tblDepartment(Dept, Name) values(@p0, @p0)", dept)
+        Db.Scalar("insert into tblDepartment(Dept, Name) values(@p0, @p0)", none)
         Dim ids = {"DeptID1", "DeptID2", "DeptID3"}.Select(Function(c) Seed("Filtered", c, dept)).ToList()
         Db.Scalar("update tblEmployeeMast set Availble=0 where ID=@p0", Seed("Left", "DeptID1", dept))
         Using form As New frmEmpReg
@@ -37,6 +38,13 @@ Public Class EmpRegTests
             Assert.Equal(CInt(Db.Scalar("select count(*) from tblEmployeeMast where Availble=1")), Listed(form).Count)
             form.cbDept.SelectedItem = dept
             Assert.Equal(ids, Listed(form))
+            ' An empty list has no row for Detail or Delete to read.
+            form.cbDept.SelectedItem = none
+            Assert.Empty(ClosedDuring(Sub()
+                                          form.cmdDetail.PerformClick()
+                                          form.cmdDelete.PerformClick()
+                                      End Sub))
+            Assert.True(form.Grb2.Visible)
         End Using
     End Sub
 
@@ -52,6 +60,7 @@ Public Class EmpRegTests
             form.cmdNew.PerformClick()
             form.txtID.Text = id : form.txtFName.Text = "New" : form.txtLName.Text = "Hire" : form.txtDepartment.Text = "D1" : form.txtSalary.Text = "1500"
             Assert.Empty(ClosedDuring(Sub() form.cmdSave.PerformClick()))
+            Assert.Contains(id, Listed(form))
             ' New empties every personal box, Ref. Salary too, so what is typed next is all that is saved.
             form.cmdNew.PerformClick()
             form.txtID.Text = second : form.txtFName.Text = "Next" : form.txtLName.Text = "Hire" : form.txtSalary.Text &= "2000"
@@ -92,26 +101,36 @@ Public Class EmpRegTests
         Assert.Null(Db.Scalar("select ID from tblEmployeeMast where ID=@p0", id))
     End Sub
 
-    ''' <summary>Opens the records of one kind, adds one and saves it; gives what the save showed.</summary>
-    Private Shared Function AddAndSave(ByVal form As frmEmpReg, ByVal kind As Button, ByVal panel As GroupBox) As String
+    ''' <summary>
+    ''' Opens the records of one kind, adds one, types into its boxes (each box followed by its text)
+    ''' and saves it; gives what the save showed.
+    ''' </summary>
+    Private Shared Function AddAndSave(ByVal form As frmEmpReg, ByVal kind As Button, ByVal panel As GroupBox, ByVal ParamArray typed() As Object) As String
         kind.PerformClick()
         Assert.True(form.dgEEF.Visible)
         form.cmdAdd.PerformClick()
         Assert.Equal({panel}, {form.grbEdu, form.grbExp, form.grbFam, form.dgEEF}.Where(Function(c) c.Visible))
+        For i As Integer = 0 To typed.Length - 1 Step 2
+            CType(typed(i), TextBox).Text = CStr(typed(i + 1))
+        Next
         Return String.Join("", ClosedDuring(Sub() form.cmdSaved.PerformClick()))
     End Function
 
     <Fact>
-    Public Sub EducationExperienceAndFamilyShowTheirPanelAndTheServersError()
+    Public Sub EducationExperienceAndFamilyShowTheirPanelAndSaveTheirOwnBoxes()
+        Dim id As String = Db.NewKey("E")
         Using form As New frmEmpReg
             form.Show()
             Assert.Equal("Can not insert data of Education into tblEducationEmp without EmployeeNo", AddAndSave(form, form.cmdEdu, form.grbEdu))
-            form.txtID.Text = "E1"
-            Assert.Contains("near ""From"": syntax error", AddAndSave(form, form.cmdEdu, form.grbEdu))
-            form.txtSalary.Text = "900" : form.txtoldSalary.Text = "800"
-            Assert.Contains("near ""From"": syntax error", AddAndSave(form, form.cmdExp, form.grbExp))
+            form.txtID.Text = id
+            Assert.Empty(AddAndSave(form, form.cmdEdu, form.grbEdu, form.txtUniversity, "Uni", form.txtFrom, "1990", form.txtDiploma, "BSc"))
+            form.txtSalary.Text = "900"
+            Assert.Empty(AddAndSave(form, form.cmdExp, form.grbExp, form.txtCompany, "Firm", form.txtExpFrom, "2000", form.txtExpTo, "2004", form.txtoldSalary, "800"))
             Assert.Equal({"900", ""}, {form.txtSalary.Text, form.txtoldSalary.Text})
-            Assert.Contains("9 values for 6 columns", AddAndSave(form, form.cmdFam, form.grbFam))
+            Assert.Empty(AddAndSave(form, form.cmdFam, form.grbFam, form.txtFullname, "Kin", form.txtRelation, "Sister", form.txtAge, "30", form.txtRelationAddress, "Town", form.txtCareer, "Nurse"))
         End Using
+        Assert.Equal("Uni", Db.Scalar("select School from tblEducationEmp where ID=@p0 and [From]=@p1 and Qualification=@p2", id, "1990", "BSc"))
+        Assert.Equal("Firm", Db.Scalar("select Company from tblExperienceEmp where ID=@p0 and [From]=@p1 and [To]=@p2 and Salary=@p3", id, "2000", "2004", "800"))
+        Assert.Equal("Kin", Db.Scalar("select Name from tblFamilyRelationEmp where ID=@p0 and Relation=@p1 and DOB=@p2 and Address=@p3 and Profession=@p4", id, "Sister", "30", "Town", "Nurse"))
     End Sub
 End Class

@@ -35,6 +35,7 @@ Public Class LoginTests
                                             login.cmdLogin.PerformClick()
                                         End Sub)
         Assert.Equal("admin", gsUserName)
+        Assert.NotEqual("admin", Db.Scalar("select Password from tblUsers where Username=@p0", "admin"))
         Assert.False(Application.OpenForms.OfType(Of frmLogin)().Any(Function(f) f.Visible))
         Assert.True(main.Enabled)
         main.Close()

@@ -30,6 +30,7 @@ Public Class ReportTests
             reports.Show()
             Assert.Contains(dept, reports.cmbDepartment.Items.Cast(Of String)())
             Assert.Equal(CInt(Db.Scalar("select count(*) from tblDepartment")), reports.cmbDepartment.Items.Count)
+            Assert.Equal(Year(Today), CInt(reports.cmbYear.Items(reports.cmbYear.Items.Count - 1)))
             Assert.Equal(Enumerable.Range(1, 12).Select(Function(m) m.ToString("00")), reports.cmbMonth.Items.Cast(Of String)())
             Assert.Equal({"el.rpt", "eld.rpt", "er.rpt", "ec.rpt", "ad.rpt", "sd.rpt"}, Files(reports))
 
@@ -78,8 +79,15 @@ Public Class ReportTests
         Using reports As New frmReports
             reports.Show()
             Assert.Empty(Run(reports, "sd.rpt", reports.btnPrint))
-            Assert.Equal("sd.rpt", reports.csView.ReportSource)
+            Assert.Equal("c:\humanresource\humanresource\sd.rpt", reports.csView.ReportSource)
             Assert.Equal(0, CInt(Db.Scalar("select count(*) from tblRptDistribution")))
+            ' With no report chosen, OK and Print run and show nothing.
+            reports.lstReports.SelectedIndex = -1
+            Assert.Empty(ClosedDuring(Sub()
+                                          reports.btnOK.PerformClick()
+                                          reports.btnPrint.PerformClick()
+                                      End Sub))
+            Assert.Equal("c:\humanresource\humanresource\sd.rpt", reports.csView.ReportSource)
             reports.btnClose.PerformClick()
             Assert.False(reports.Visible)
         End Using
