@@ -1,4 +1,4 @@
-Imports mshchart20lib
+Imports MSChart20Lib
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
 Imports CrystalDecisions.CrystalReports.Engine
