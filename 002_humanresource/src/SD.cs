@@ -4,11 +4,8 @@ namespace humanresource
     using CrystalDecisions.CrystalReports.Engine;
     using CrystalDecisions.ReportSource;
     using CrystalDecisions.Shared;
-    using Microsoft.VisualBasic.CompilerServices;
     using System.ComponentModel;
     using System.Drawing;
-    using System.Runtime.CompilerServices;
-    using Microsoft.VisualBasic;
 
     [ToolboxBitmap(typeof(ExportOptions), "report.bmp")]
     public class CachedSD : Component, ICachedReport
