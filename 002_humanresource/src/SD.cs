@@ -28,8 +28,7 @@ namespace humanresource
         /// </summary>
         virtual public string GetCustomizedCacheKey(RequestContext request)
         {
-            string key = null;
-            return key;
+            return null;
         }
 
         virtual public bool IsCacheable

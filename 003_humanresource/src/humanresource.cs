@@ -110,23 +110,20 @@ namespace humanresource
 		}
 		public virtual ReportDocument CreateReport()
 		{
-			ReportDocument reportObject;
 			// A new report instance is built on every call; the viewer decides whether to reuse it
 			// according to IsCacheable and CacheTimeOut.
 			EC rpt = new EC();
 			// Passes this component's site to the report so both share the same design-time
 			// container.
 			rpt.Site = this.Site;
-			reportObject = rpt;
-			return reportObject;
+			return rpt;
 		}
 
 		public virtual string GetCustomizedCacheKey(CrystalDecisions.Shared.RequestContext request)
 		{
 			// Returning null leaves the key to the caching framework rather than varying it per
 			// request.
-			string key = null;
-			return key;
+			return null;
 		}
 	}
 }

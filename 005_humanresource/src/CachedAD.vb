@@ -26,9 +26,7 @@ Public Class CachedAD
     ''' Returns Nothing for every request, so no custom key is given.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String
-        key = Nothing
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>

@@ -26,9 +26,7 @@ Public Class CachedEC
     ''' No custom cache key is ever supplied, whatever the request.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String
-        key = Nothing
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>

@@ -27,9 +27,7 @@ Public Class CachedSD
     ''' Nothing means no custom key is supplied for any request.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String
-        key = Nothing
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>
