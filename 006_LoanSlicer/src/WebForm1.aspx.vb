@@ -66,7 +66,7 @@ Public Class WebForm1
 		dblSlicer = CDbl(txtSlicerAmount.Text)
 
 		If dblSlicer = 0 Then
-			dblSlicer = CDbl(dblM + (dblM / 12))
+			dblSlicer = dblM + (dblM / 12)
 		End If
 
 		txtSlicerAmount.Text = CStr(dblSlicer)
