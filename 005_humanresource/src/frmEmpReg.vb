@@ -174,7 +174,6 @@ Public Class frmEmpReg
 
         Dim _Connection As New SqlConnection(sConnString)
         Dim sqlCmdBuilder As SqlCommandBuilder
-        Dim _dataGrid As DataGrid
         ' Only rows whose Availble flag is 1 are listed. DeleteEmp removes the row outright rather
         ' than clearing this flag.
         Dim _ssql As String = "Select ID,FirstName,LastName,Sex,Province,TitleID1 as Title,DeptID1 as Department,ContractType,Education,Salary from tblEmployeeMast where Availble=1 "
@@ -196,14 +195,12 @@ Public Class frmEmpReg
         ' Fill opens and closes _Connection itself, since the connection is closed when Fill is
         ' called.
         sqlDataAdapter2.Fill(dsDataSet, _table)
-        _dataGrid = Me.dgView
-        With _dataGrid
+        With dgView
             .CaptionText = "Employee"
             .AllowSorting = True
             .AlternatingBackColor = Color.Bisque
             .SetDataBinding(dsDataSet, _table)
         End With
-        _dataGrid = Nothing
     End Sub
 
     ''' <summary>
