@@ -6,7 +6,7 @@ Partial Public Class frmMain
         ' Runs inside the constructor, so the splash is shown and hidden before the main window
         ' appears.
         StartUp() 'start up
-        addContexMenu()
+        addContextMenu()
     End Sub
 
     ''' <summary>
@@ -30,32 +30,32 @@ Partial Public Class frmMain
         Application.Run(New frmMain)
     End Sub
 
-    Private ChildForm2 As frmLogin
+    Private frmLogin As frmLogin
     Dim cmContextMenu As New ContextMenu
-    Dim menuItemA As New MenuItem("&Log Off")
-    Dim menuItemB As New MenuItem("&Exit")
+    Dim menuItemLogOff As New MenuItem("&Log Off")
+    Dim menuItemExit As New MenuItem("&Exit")
 
 #Region "context contextMenu"
-    Private Sub addContexMenu()
+    Private Sub addContextMenu()
 
         With cmContextMenu
-            .MenuItems.Add(menuItemA)
-            .MenuItems.Add(menuItemB)
+            .MenuItems.Add(menuItemLogOff)
+            .MenuItems.Add(menuItemExit)
         End With
         NotifyIcon.ContextMenu = cmContextMenu 'add
-        AddHandler menuItemA.Click, AddressOf MenuItemAClick
-        AddHandler menuItemB.Click, AddressOf MenuItemBClick
+        AddHandler menuItemLogOff.Click, AddressOf MenuItemLogOffClick
+        AddHandler menuItemExit.Click, AddressOf MenuItemExitClick
     End Sub
-    Public Sub MenuItemAClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub MenuItemLogOffClick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Opens a new modal login over the running window, and child windows already open stay
         ' open.
-        ChildForm2 = New frmLogin
-        ChildForm2.ShowDialog()
+        frmLogin = New frmLogin
+        frmLogin.ShowDialog()
     End Sub
     ''' <summary>
     ''' End stops the process at once, without closing forms or running Dispose.
     ''' </summary>
-    Public Sub MenuItemBClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
+    Public Sub MenuItemExitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         End
     End Sub
 #End Region
@@ -90,9 +90,9 @@ Partial Public Class frmMain
 
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ChildForm2 = New frmLogin
+        frmLogin = New frmLogin
         ' Modal, so the main window does not appear until the login dialog closes.
-        ChildForm2.ShowDialog()
+        frmLogin.ShowDialog()
 
     End Sub
 

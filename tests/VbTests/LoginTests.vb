@@ -45,6 +45,6 @@ Public Class LoginTests
     Public Sub TrayLogOffShowsTheLoginAgain()
         Dim main As frmMain = Nothing
         ClosedDuring(Sub() main = New frmMain)
-        Assert.Equal({"frmLogin"}, ClosedDuring(Sub() main.MenuItemAClick(Nothing, EventArgs.Empty)))
+        Assert.Equal({"frmLogin"}, ClosedDuring(Sub() main.MenuItemLogOffClick(Nothing, EventArgs.Empty)))
     End Sub
 End Class
