@@ -45,7 +45,6 @@ Public Class frmEmpReg
                 Exit Sub
             Else
 
-                strSql = ""
                 strSql = "Insert into tblEmployeeMast(ID,Firstname,Lastname,Sex,Birthdate,PlaceofBirth,Pernament,Resident,Ward,District,City,Province,Tel,Salary,Workdate,Marital,Religion,HomeEmail,TitleID1 ,DeptID1,WorkingPlace,ContractType,IDCardNo,DateofIssue,PlaceofIssue,Nationality,Party)"
                 strSql = strSql & " values(@ID,@Firstname,@Lastname,@Sex,@Birthdate,@PlaceofBirth,@Pernament,@Resident,@Ward,@District,@City,@Province,@Tel"
                 strSql = strSql & ",@Salary,@Workdate,@Marital,@Religion,@HomeEmail,@TitleID1,@DeptID1,@WorkingPlace,@ContractType,@IDCardNo,@DateofIssue,@PlaceofIssue,@Nationality,@Party)"
@@ -495,7 +494,6 @@ Public Class frmEmpReg
                 MsgBox("Please click New button first")
                 Exit Sub
             Else
-                strSql = ""
                 strSql = "Insert into tblEmployeeMast(ID,Firstname,Lastname,Sex,Birthdate,PlaceofBirth,Pernament,Resident,Ward,District,City,Province,Tel,Salary,Workdate,Marital,Religion,HomeEmail,TitleID1 ,DeptID1,WorkingPlace,ContractType,IDCardNo,DateofIssue,PlaceofIssue,Nationality,Party)"
                 strSql = strSql & " values(@ID,@Firstname,@Lastname,@Sex,@Birthdate,@PlaceofBirth,@Pernament,@Resident,@Ward,@District,@City,@Province,@Tel"
                 strSql = strSql & ",@Salary,@Workdate,@Marital,@Religion,@HomeEmail,@TitleID1,@DeptID1,@WorkingPlace,@ContractType,@IDCardNo,@DateofIssue,@PlaceofIssue,@Nationality,@Party)"

@@ -79,7 +79,6 @@ Partial Public Class frmMain
         ' to be painted explicitly here.
         objflash.Refresh()
         Dim i As Int32 = 0
-        i = 0
         ' Counts to 10001 with no pause or message pumping, so how long the splash stays up
         ' depends only on machine speed.
         Do

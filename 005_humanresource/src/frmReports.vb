@@ -66,7 +66,6 @@ Public Class frmReports
         LoadDept()
         getPeriod("M")
         LoadReport("M")
-        cmbDepartment.Items.Contains(0)
         For sYear = 1990 To Year(Today)
             cmbYear.Items.Add(sYear)
         Next
