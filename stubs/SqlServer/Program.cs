@@ -32,7 +32,7 @@ static class Server
             if (m.Success)
                 Procs[m.Groups[1].Value] = (Regex.Matches(m.Groups[2].Value, @"@\w+").Select(p => p.Value).ToArray(), m.Groups[3].Value);
             else if (empty)
-                new Session(null).Run(batch, new(), 0xFD);
+                new Session(null).Run(batch, new(), Session.Done);
         }
         var port = args.Length > 2 ? int.Parse(args[2]) : 1433;
         var listener = new TcpListener(IPAddress.Loopback, port);
@@ -51,7 +51,7 @@ class Session
 {
     enum Kind { Int, BigInt, Bit, Float, Text, Max }
 
-    const byte Done = 0xFD, DoneProc = 0xFE, DoneInProc = 0xFF;
+    internal const byte Done = 0xFD, DoneProc = 0xFE, DoneInProc = 0xFF;
     const int More = 0x01, Error = 0x02, Count = 0x10;
     // SQL_Latin1_General_CP1_CI_AS
     static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
