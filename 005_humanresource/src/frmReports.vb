@@ -13,6 +13,8 @@ Public Class frmReports
    '*******************************************Routines*********************************************
    
     Dim lsMonth = Strings.Right(gsCurrentMonth, 4)
+    ' The folder that OK and Print both take the report files from.
+    Const ReportFolder As String = "c:\humanresource\humanresource\"
 
     Private Sub getPeriod(ByVal strPeriod As String)
         cmbMonth.Items.Clear()
@@ -143,7 +145,7 @@ Public Class frmReports
         ' The stored procedure runs before the report is bound and refreshed, so the report reads
         ' the data it has just prepared.
         mdHR.doSQL(sSql)
-        csView.ReportSource = "c:\humanresource\humanresource\" & OptName
+        csView.ReportSource = ReportFolder & OptName
         csView.RefreshReport()
 
     End Sub
@@ -167,7 +169,7 @@ Public Class frmReports
         ' Shows the report without running its stored procedure first; with none chosen there is
         ' nothing to show.
         If lstReports.SelectedIndex < 0 Then Exit Sub
-        csView.ReportSource = "c:\humanresource\humanresource\" & Strings.Right(lstReports.SelectedItem, Len(lstReports.SelectedItem) - (InStr(lstReports.SelectedItem, "-")))
+        csView.ReportSource = ReportFolder & Strings.Right(lstReports.SelectedItem, Len(lstReports.SelectedItem) - (InStr(lstReports.SelectedItem, "-")))
         csView.RefreshReport()
     End Sub
 
